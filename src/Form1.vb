@@ -133,6 +133,7 @@ Public Class Form1
                     mnuINFO.Checked = HeaderPanel.Visible
 
                     mnuStatistics.Visible = True
+                    mnuStatistics.Enabled = True
 
                     HideSomeColumns()
                     ReColorTableRows_And_Add_SpecCount()
