@@ -678,9 +678,12 @@ Public Class Form1
         ' With no flagged rows the grid and filter state are left untouched.
         If selectedRows.Distinct.Count <> 0 Then
             DGV1.ClearSelection()
-            ' Hiding the row that holds the current cell throws, so the current cell is cleared
-            ' before any row's Visible is set to False.
+            ' Hiding the row that holds the current cell, or the row at the binding's position,
+            ' throws, so the current cell is cleared and the position moved to the first row to
+            ' show before any row's Visible is set to False.
             DGV1.CurrentCell = Nothing
+            selectedRows(0).Visible = True
+            BindingContext(DGV1.DataSource).Position = selectedRows(0).Index
 
             ' DGV1.Tag holds the active filter. Clicking the same filter again shows all rows and
             ' clears the Tag; clicking another filter switches to it directly.
@@ -743,6 +746,8 @@ Public Class Form1
         If selectedRows.Distinct.Count <> 0 Then
             DGV1.ClearSelection()
             DGV1.CurrentCell = Nothing
+            selectedRows(0).Visible = True
+            BindingContext(DGV1.DataSource).Position = selectedRows(0).Index
 
             If DGV1.Tag <> "ShowOOG" Then
                 DGV1.Tag = "ShowOOG"
@@ -800,6 +805,8 @@ Public Class Form1
         If selectedRows.Distinct.Count <> 0 Then
             DGV1.ClearSelection()
             DGV1.CurrentCell = Nothing
+            selectedRows(0).Visible = True
+            BindingContext(DGV1.DataSource).Position = selectedRows(0).Index
 
             If DGV1.Tag <> "ShowIMDG" Then
                 DGV1.Tag = "ShowIMDG"
