@@ -116,8 +116,12 @@ Module BAPLIE
             End Select
         Next
 
+        ' ISOCodeParser decodes a picture each time, so each ISO code is typed once.
+        Dim reeferTypes As New Dictionary(Of String, Boolean)
         For Each r As DataRow In table.Rows
-            If Not IsDBNull(r("ISO")) AndAlso New ISOCodeParser(r("ISO")).TypeCode = "RF" Then r("IsREEFER") = True
+            Dim iso = r("ISO").ToString
+            If Not reeferTypes.ContainsKey(iso) Then reeferTypes(iso) = New ISOCodeParser(iso).TypeCode = "RF"
+            If reeferTypes(iso) Then r("IsREEFER") = True
             If r("IsREEFER") AndAlso IsDBNull(r("SP")) Then r("SP") = "Empty"
         Next
 
