@@ -364,9 +364,9 @@ Public Class Form1
         End If
 
         If Path.GetExtension(SFD.FileName) = ".csv" Then
-            ' CSV uses the system list separator so Excel in the same locale splits the columns,
-            ' for example ";" where the decimal mark is a comma.
-            listSeparator = My.Computer.Info.InstalledUICulture.TextInfo.ListSeparator
+            ' CSV uses the list separator of the user's regional settings, as Excel does, so the
+            ' columns split, for example ";" where the decimal mark is a comma.
+            listSeparator = Globalization.CultureInfo.CurrentCulture.TextInfo.ListSeparator
         End If
 
         csv.Add("")
@@ -380,10 +380,14 @@ Public Class Form1
         ' All rows are exported, including rows hidden by a filter.
         For Each Row As DataGridViewRow In DGV1.Rows
             csv.Add("")
+            ' A description holding the separator or a quote is quoted, its quotes doubled, so the
+            ' columns stay in place.
+            Dim description = Row.Cells("Description").Value.ToString.Replace(vbCrLf, "|")
+            If description.Contains(listSeparator) OrElse description.Contains("""") Then description = """" & description.Replace("""", """""") & """"
             For Each Column As DataGridViewColumn In DGV1.Columns
                 If (Column.HeaderText = "OriginalBAPLIEData") Then Continue For
 
-                csv(csv.Count - 1) &= If(Column.HeaderText = "Description", Row.Cells(Column.HeaderText).Value.ToString.Replace(vbCrLf, "|") & listSeparator, Row.Cells(Column.HeaderText).Value & listSeparator)
+                csv(csv.Count - 1) &= If(Column.HeaderText = "Description", description & listSeparator, Row.Cells(Column.HeaderText).Value & listSeparator)
             Next
         Next
         Try
@@ -417,10 +421,11 @@ Public Class Form1
         For Each Row As DataGridViewRow In DGV1.Rows
             If Not IsDBNull(Row.Cells("Position").Value) Then
                 ' Position match is case-sensitive. Every match is added to the selection without
-                ' clearing earlier ones, and the view ends scrolled to the last match.
+                ' clearing earlier ones, and the view ends scrolled to the last match that a filter
+                ' does not hide.
                 If Row.Cells("Position").Value.ToString.Contains(CellPosition) Then
                     Row.Selected = True
-                    DGV1.FirstDisplayedScrollingRowIndex = Row.Index
+                    If Row.Visible Then DGV1.FirstDisplayedScrollingRowIndex = Row.Index
                 End If
             End If
         Next
@@ -436,7 +441,7 @@ Public Class Form1
                 ' Number match ignores case.
                 If Row.Cells("Number").Value.ToString.ToUpper.Contains(dgNumber.ToUpper) Then
                     Row.Selected = True
-                    DGV1.FirstDisplayedScrollingRowIndex = Row.Index
+                    If Row.Visible Then DGV1.FirstDisplayedScrollingRowIndex = Row.Index
                 End If
             End If
         Next

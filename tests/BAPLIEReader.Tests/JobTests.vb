@@ -101,6 +101,14 @@ Public Class JobTests
         Answer(Sub() Main.byNumber.PerformClick(), Typed(""))
 
         Assert.That(Main.DGV1.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index).OrderBy(Function(i) i), [Is].EqualTo({1, 3}))
+
+        ' Matches that a filter hides are not scrolled to.
+        Main.mnuListReefer.PerformClick()
+        Dim scrolledToAShownRow = Function() Main.DGV1.Rows(Main.DGV1.FirstDisplayedScrollingRowIndex).Visible
+        Answer(Sub() Main.byPosition.PerformClick(), Typed("0160"))
+        Assert.That(scrolledToAShownRow())
+        Answer(Sub() Main.byNumber.PerformClick(), Typed("mscu1"))
+        Assert.That(scrolledToAShownRow())
     End Sub
 
     <Test>
@@ -176,7 +184,10 @@ Public Class JobTests
 
     <Test>
     Public Sub SaveTableAs_WritesEveryRowTabSeparatedOrWithTheListSeparator()
-        Open(Data("v22.edi"))
+        Dim separator = Globalization.CultureInfo.CurrentCulture.TextInfo.ListSeparator
+        Dim file = Data("v22.edi", copy:=True)
+        IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("+PAINT'", "+PAINT" & separator & " RED'"))
+        Open(file)
         Dim text = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N") & ".txt")
         Dim csv = Path.ChangeExtension(text, ".csv")
         Answer(Sub() FromFileMenu(Main.mnuSaveAs), FileName(text))
@@ -186,8 +197,9 @@ Public Class JobTests
         Assert.That(lines.Length, [Is].EqualTo(5))
         Assert.That(lines(0), [Does].StartWith("Position" & vbTab & "Number" & vbTab).And.Not.Contain("OriginalBAPLIEData"))
         Assert.That(lines(1), [Does].StartWith("0120382" & vbTab & "MSCU1234565" & vbTab))
-        Dim separator = Globalization.CultureInfo.InstalledUICulture.TextInfo.ListSeparator
-        Assert.That(IO.File.ReadAllLines(csv)(1), [Does].StartWith("0120382" & separator & "MSCU1234565" & separator))
+        ' A description holding the separator is quoted, so the columns stay in place.
+        Assert.That(IO.File.ReadAllLines(csv)(1), [Does].StartWith("0120382" & separator & "MSCU1234565" & separator).
+                    And.Contain(separator & """PAINT" & separator & " RED|CORROSIVE LIQUID""" & separator))
     End Sub
 
     <Test>
