@@ -104,6 +104,11 @@ Public Class Form1
                 If dt.Rows.Count <> 0 Then
                     CurrentFilePath = filename
                     DGV1.DataSource = dt
+                    ' The new rows are all shown, so no filter stays marked active.
+                    DGV1.Tag = ""
+                    mnuListDG.Font = New Font(mnuListDG.Font, FontStyle.Regular)
+                    mnuListReefer.Font = New Font(mnuListReefer.Font, FontStyle.Regular)
+                    mnuListOOG.Font = New Font(mnuListOOG.Font, FontStyle.Regular)
                     DGV1.ClearSelection()
                     ClearContainerInfoPanel()
                     ResizeColumnsInDGV1()

@@ -864,10 +864,8 @@ Public Class ISOCodeParser
                         Me.Description = "Dry Bulk container, Pressurized, Horizontal discharge, test pressure 150 kPa "
                         Me.TypeCode = "DV"
                     Case "86"
-                        ' This key sets TypeCode "FL", so it shows the platform picture instead of
-                        ' the general-purpose one.
-                        Me.Description = "FL Dry Bulk container, Pressurized, Horizontal discharge, test pressure 265 kPa "
-                        Me.TypeCode = "FL"
+                        Me.Description = "Dry Bulk container, Pressurized, Horizontal discharge, test pressure 265 kPa "
+                        Me.TypeCode = "DV"
                     Case "87"
                         Me.Description = "Dry Bulk container, Pressurized, Tipping discharge, test pressure 150 kPa"
                         Me.TypeCode = "DV"

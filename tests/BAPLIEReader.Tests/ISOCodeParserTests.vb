@@ -53,7 +53,7 @@ Public Class ISOCodeParserTests
             Assert.That(.TypeName, [Is].Null)
         End With
         Dim typeCodes = From code In {"4532", "4551", "4565", "4586", "4576", "4595", "4539"} Select New ISOCodeParser(code).TypeCode
-        Assert.That(typeCodes, [Is].EqualTo({"RF", "OT", "FL", "FL", "TK", "AS", Nothing}))
+        Assert.That(typeCodes, [Is].EqualTo({"RF", "OT", "FL", "DV", "TK", "AS", Nothing}))
     End Sub
 
     <Test>
