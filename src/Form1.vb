@@ -288,7 +288,7 @@ Public Class Form1
         mnuOpenFile.PerformClick()
     End Sub
 
-    Private Sub РазбитьНаСтрокиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles mnuSeparateLines.Click
+    Private Sub mnuSeparateLines_Click(sender As Object, e As EventArgs) Handles mnuSeparateLines.Click
         ' Tag holds the path of the last file that loaded with rows. Nothing compares equal to ""
         ' here, so no file loaded also exits.
         If mnuOpenFile.Tag = "" Then Exit Sub
@@ -322,7 +322,7 @@ Public Class Form1
         Process.Start("mailto:author@mail.example")
     End Sub
 
-    Private Sub ToolStripMenuItem1_DropDownOpening(sender As Object, e As EventArgs) Handles mnuFile.DropDownOpening
+    Private Sub mnuFile_DropDownOpening(sender As Object, e As EventArgs) Handles mnuFile.DropDownOpening
         ' Recomputed every time the menu opens, so file actions follow whether the grid currently
         ' has rows.
         If DGV1.RowCount <> 0 Then
@@ -339,7 +339,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ПосмотретьОткрытыйФайлToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles mnuOpenAsText.Click
+    Private Sub mnuOpenAsText_Click(sender As Object, e As EventArgs) Handles mnuOpenAsText.Click
         If mnuOpenFile.Tag = "" Then Exit Sub
         ' Same reformatting as SEPARATE FILE BY LINES, but written to a temp file so the opened
         ' file stays unchanged. Any failure is swallowed and nothing is shown.

@@ -15,7 +15,7 @@ Public Class frmEXPORT
     ''' <summary>
     ''' CheckedChanged fires both for the button losing the check and for the one gaining it.
     ''' </summary>
-    Private Sub RadiaoButtonsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbPOL.CheckedChanged, rbPOD.CheckedChanged, rbPOLPlusPOD.CheckedChanged, rbBAYNUMBER.CheckedChanged, rbOPERATOR.CheckedChanged, rbIMDG.CheckedChanged, rbOOG.CheckedChanged, rbREEFER.CheckedChanged, rbDGRFOOG.CheckedChanged
+    Private Sub RadioButtons_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbPOL.CheckedChanged, rbPOD.CheckedChanged, rbPOLPlusPOD.CheckedChanged, rbBAYNUMBER.CheckedChanged, rbOPERATOR.CheckedChanged, rbIMDG.CheckedChanged, rbOOG.CheckedChanged, rbREEFER.CheckedChanged, rbDGRFOOG.CheckedChanged
         DisableAll()
     End Sub
 
@@ -64,7 +64,7 @@ Public Class frmEXPORT
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEXPORT.Click
+    Private Sub btnEXPORT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEXPORT.Click
         Dim ExportList As New List(Of String)
         Dim cnt As Integer = 0
 
