@@ -44,7 +44,7 @@ Partial Class Form1
         Me.mnuSearch2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.byPosition = New System.Windows.Forms.ToolStripMenuItem()
         Me.byNumber = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ChnagePOLPODToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ChangePOLPODToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuListDG = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuListReefer = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuListOOG = New System.Windows.Forms.ToolStripMenuItem()
@@ -289,7 +289,7 @@ Partial Class Form1
         '
         'mnuTools
         '
-        Me.mnuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSearch2, Me.ChnagePOLPODToolStripMenuItem})
+        Me.mnuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSearch2, Me.ChangePOLPODToolStripMenuItem})
         Me.mnuTools.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.mnuTools.Image = CType(resources.GetObject("mnuTools.Image"), System.Drawing.Image)
         Me.mnuTools.Name = "mnuTools"
@@ -316,11 +316,11 @@ Partial Class Form1
         Me.byNumber.Size = New System.Drawing.Size(128, 22)
         Me.byNumber.Text = "Number"
         '
-        'ChnagePOLPODToolStripMenuItem
+        'ChangePOLPODToolStripMenuItem
         '
-        Me.ChnagePOLPODToolStripMenuItem.Name = "ChnagePOLPODToolStripMenuItem"
-        Me.ChnagePOLPODToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
-        Me.ChnagePOLPODToolStripMenuItem.Text = "Change POL/POD"
+        Me.ChangePOLPODToolStripMenuItem.Name = "ChangePOLPODToolStripMenuItem"
+        Me.ChangePOLPODToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
+        Me.ChangePOLPODToolStripMenuItem.Text = "Change POL/POD"
         '
         'mnuListDG
         '
@@ -1341,7 +1341,7 @@ Partial Class Form1
     Friend WithEvents mnuSearch2 As ToolStripMenuItem
     Friend WithEvents byPosition As ToolStripMenuItem
     Friend WithEvents byNumber As ToolStripMenuItem
-    Friend WithEvents ChnagePOLPODToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangePOLPODToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Loperator As Label
     Friend WithEvents OHHH As Label
     Friend WithEvents ORRR As Label

@@ -891,7 +891,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ChnagePOLPODToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChnagePOLPODToolStripMenuItem.Click
+    Private Sub ChangePOLPODToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangePOLPODToolStripMenuItem.Click
         ChangePOLPOD.ShowDialog(Me)
     End Sub
 

@@ -115,7 +115,7 @@ Public Class JobTests
     Public Sub ChangePOD_RewritesTheGridTheRawDataAndTheFile()
         Dim file = Data("v22.edi", copy:=True)
         Open(file)
-        Answer(Sub() Main.ChnagePOLPODToolStripMenuItem.PerformClick(),
+        Answer(Sub() Main.ChangePOLPODToolStripMenuItem.PerformClick(),
                Function(dialog)
                    Dim change = DirectCast(dialog, ChangePOLPOD)
                    If Not change.rbPOD.Checked Then
