@@ -437,14 +437,14 @@ Public Class Form1
     End Sub
 
     Private Sub byNumber_Click(sender As Object, e As EventArgs) Handles byNumber.Click
-        Dim dgNumber As String = InputBox("Enter container number to find in the list:", "Search by Number", "")
+        Dim ContainerNumber As String = InputBox("Enter container number to find in the list:", "Search by Number", "")
 
-        If dgNumber = "" Then Exit Sub
+        If ContainerNumber = "" Then Exit Sub
 
         For Each Row As DataGridViewRow In DGV1.Rows
             If Not IsDBNull(Row.Cells("Number").Value) Then
                 ' Number match ignores case.
-                If Row.Cells("Number").Value.ToString.ToUpper.Contains(dgNumber.ToUpper) Then
+                If Row.Cells("Number").Value.ToString.ToUpper.Contains(ContainerNumber.ToUpper) Then
                     Row.Selected = True
                     If Row.Visible Then DGV1.FirstDisplayedScrollingRowIndex = Row.Index
                 End If
@@ -616,29 +616,29 @@ Public Class Form1
             TEDISource.Text = DGV1("OriginalBAPLIEData", RowIndex).Value.ToString
 
             ''// DG=LIST
-            Dim str() = DGV1("DG-Class", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
-            Dim str2() = DGV1("UNNo", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
-            Dim str3() = DGV1("IMDG(kg)", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
-            Dim str4() = DGV1("Description", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
+            Dim dgClasses() = DGV1("DG-Class", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
+            Dim unNumbers() = DGV1("UNNo", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
+            Dim dgWeights() = DGV1("IMDG(kg)", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
+            Dim descriptions() = DGV1("Description", RowIndex).Value.ToString.Split(BAPLIE_Reader.listSep)
 
             ''// добавим отдельно DG-Класс
-            For I As Integer = 0 To str.Length - 1
-                LV_DG.Items.Add(str(I)).SubItems.AddRange(New String() {"", "", ""})
+            For I As Integer = 0 To dgClasses.Length - 1
+                LV_DG.Items.Add(dgClasses(I)).SubItems.AddRange(New String() {"", "", ""})
             Next
             ''// добавим отдельно UN
-            For I As Integer = 0 To str2.Length - 1
-                LV_DG.Items.Item(I).SubItems(1).Text = str2(I)
+            For I As Integer = 0 To unNumbers.Length - 1
+                LV_DG.Items.Item(I).SubItems(1).Text = unNumbers(I)
             Next
             ''// добавим отдельно ВЕС ОПАСНИ
-            For I As Integer = 0 To str3.Length - 1
-                LV_DG.Items.Item(I).SubItems(2).Text = str3(I)
+            For I As Integer = 0 To dgWeights.Length - 1
+                LV_DG.Items.Item(I).SubItems(2).Text = dgWeights(I)
             Next
             ''// добавим отдельно ОПИСАНИЕ
-            For I As Integer = 0 To str4.Length - 1
+            For I As Integer = 0 To descriptions.Length - 1
                 If LV_DG.Items.Count - 1 < I Then
-                    LV_DG.Items.Item(LV_DG.Items.Count - 1).SubItems(3).Text &= str4(I).Trim.Trim(",")
+                    LV_DG.Items.Item(LV_DG.Items.Count - 1).SubItems(3).Text &= descriptions(I).Trim.Trim(",")
                 Else
-                    LV_DG.Items.Item(I).SubItems(3).Text = str4(I).Trim.Trim(",")
+                    LV_DG.Items.Item(I).SubItems(3).Text = descriptions(I).Trim.Trim(",")
                 End If
             Next
 

@@ -13,7 +13,7 @@ Public Class ISOCodeParser
     Private lengthCode As String
     Private heightcode As String
     Private typeGroupCode As String
-    Private rfSpecsCode As String
+    Private typeDetailCode As String
     ''' <summary>
     ''' Holds the trimmed, upper-cased input, so lower-case input such as "45g1" matches the
     ''' upper-case letter cases. GetFullData checks its length again to decide between the summary
@@ -61,29 +61,29 @@ Public Class ISOCodeParser
     ''' </summary>
     Public ReadOnly Property GetFullData As String
         Get
-            Dim str As String = ""
+            Dim summary As String = ""
             ' Uses the same four-character rule as the constructor. A code rejected there never
             ' reaches the decoded fields here, because those would all read "N/A".
             If txtCODE.Trim.Length = 4 Then
                 ' When LengthInFeet is "", the bracket shows only the type code. For example,
                 ' length code "A" gives "(DV)". For numeric type groups TypeName is never
                 ' assigned, so only the bracket follows the code.
-                str = txtCODE + String.Format(" ({0}{1}) ", LengthInFeet, TypeCode) + TypeName
-                str += vbNewLine + Description
+                summary = txtCODE + String.Format(" ({0}{1}) ", LengthInFeet, TypeCode) + TypeName
+                summary += vbNewLine + Description
                 ' Any field left at Nothing by an unlisted code character joins the text as an
                 ' empty string under VB string concatenation, so building the summary does not
                 ' throw. The HighCube suffix appears only when isHighCube is True.
-                str += vbNewLine + vbNewLine + "Height=" + height + "mm" + String.Format(" ({0})", HeightInFeet) + If(isHighCube, " HighCube", "")
-                str += vbNewLine + "Width=" + width + "mm"
-                str += vbNewLine + "Length=" + length + "mm"
+                summary += vbNewLine + vbNewLine + "Height=" + height + "mm" + String.Format(" ({0})", HeightInFeet) + If(isHighCube, " HighCube", "")
+                summary += vbNewLine + "Width=" + width + "mm"
+                summary += vbNewLine + "Length=" + length + "mm"
             Else
 
                 ' Returned for any stored code that is not exactly four characters long after
                 ' trimming, including an empty one.
-                str = "Wrong ISO Code"
+                summary = "Wrong ISO Code"
             End If
 
-            Return str
+            Return summary
         End Get
     End Property
     ''' <summary>
@@ -92,10 +92,10 @@ Public Class ISOCodeParser
     ''' Codes of the right length are decoded character by character, even when some characters are
     ''' not recognised.
     ''' </summary>
-    Public Sub New(ByVal ISOCOdeText As String)
+    Public Sub New(ByVal ISOCodeText As String)
         ' Trimming comes before the length test, so surrounding spaces do not make a valid code
         ' fail. Upper-casing lets letter codes match the upper-case cases below.
-        Me.txtCODE = ISOCOdeText.Trim.ToUpper
+        Me.txtCODE = ISOCodeText.Trim.ToUpper
         ' Exactly four characters are required. Three or five characters both take the "N/A" path.
         If Not txtCODE.Trim.Length = 4 Then
             Me.TypeName = "N/A"
@@ -120,7 +120,7 @@ Public Class ISOCodeParser
         lengthCode = Left(txtCODE, 1)
         heightcode = Mid(txtCODE, 2, 1)
         typeGroupCode = Mid(txtCODE, 3, 1)
-        rfSpecsCode = Right(txtCODE, 1)
+        typeDetailCode = Right(txtCODE, 1)
 
 
         ' The length character sets both millimetres and feet. Characters not listed here, such as
@@ -335,7 +335,7 @@ Public Class ISOCodeParser
                 Me.TypeCode = "DV"
                 ' Within a letter group, a fourth character that is not a digit matches no case.
                 ' Description then stays Nothing while TypeName and TypeCode are already set.
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Openings at one or both ends"
                     Case "1"
@@ -362,7 +362,7 @@ Public Class ISOCodeParser
             Case "V"
                 Me.TypeName = "General purpose container with ventilation"
                 Me.TypeCode = "DV"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Non-mechanical system, vents at lower and upper parts of cargo space"
                     Case "1"
@@ -387,7 +387,7 @@ Public Class ISOCodeParser
             Case "B"
                 Me.TypeName = "Dry bulk container"
                 Me.TypeCode = "DV"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Closed"
                     Case "1"
@@ -412,7 +412,7 @@ Public Class ISOCodeParser
             Case "S"
                 Me.TypeName = "Named cargo container"
                 Me.TypeCode = "DV"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Livestock carrier"
                     Case "1"
@@ -439,7 +439,7 @@ Public Class ISOCodeParser
             Case "R"
                 Me.TypeName = "Reefer/thermal container"
                 Me.TypeCode = "RF"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Mechanically refrigerated"
                     Case "1"
@@ -464,7 +464,7 @@ Public Class ISOCodeParser
             Case "H"
                 Me.TypeName = "Reefer/thermal container"
                 Me.TypeCode = "RF"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Refrigerated and/or heated with removable equipment located externally; heat transfer coefficient K=0.4 W/(m2.K)"
                     Case "1"
@@ -490,7 +490,7 @@ Public Class ISOCodeParser
             Case "U"
                 Me.TypeName = "Open-top container"
                 Me.TypeCode = "OT"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Opening(s) at one or both ends"
                     Case "1"
@@ -516,7 +516,7 @@ Public Class ISOCodeParser
             Case "P"
                 Me.TypeName = "Platform (container)"
                 Me.TypeCode = "FL"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Platform (container)"
                     Case "1"
@@ -542,7 +542,7 @@ Public Class ISOCodeParser
             Case "T"
                 Me.TypeName = "Tank container"
                 Me.TypeCode = "TK"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "Minimum pressure 45 kPa"
                     Case "1"
@@ -569,7 +569,7 @@ Public Class ISOCodeParser
             Case "A"
                 Me.TypeName = "Air/Surface container"
                 Me.TypeCode = "AS"
-                Select Case rfSpecsCode
+                Select Case typeDetailCode
                     Case "0"
                         Me.Description = "N/A"
                     Case Else
@@ -586,7 +586,7 @@ Public Class ISOCodeParser
                 ' Keys not listed, such as "39" or any key with a letter in it, leave both
                 ' Description and TypeCode at Nothing. The picture then comes from the Case Else
                 ' branch below.
-                Select Case typeGroupCode & rfSpecsCode
+                Select Case typeGroupCode & typeDetailCode
                     Case "00"
                         Me.Description = "DV General purpose containers, Opening(s) at one or both ends "
                         Me.TypeCode = "DV"
