@@ -12,7 +12,7 @@ Public Class Form1
         For I As Integer = 0 To Ctrl.Controls.Count - 1
             ' DoubleBuffered is Protected on Control, so it can only be set through reflection
             ' with NonPublic. Only children are set; the form sets its own in the designer.
-            Dim M As Object = GetType(Control).InvokeMember("DoubleBuffered", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.SetProperty, Nothing, Ctrl.Controls.Item(I), {True})
+            GetType(Control).InvokeMember("DoubleBuffered", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.SetProperty, Nothing, Ctrl.Controls.Item(I), {True})
             SetDoubleBuffering(Ctrl.Controls(I))
         Next
     End Sub
@@ -45,10 +45,8 @@ Public Class Form1
     End Sub
 
     Sub CreateStartUpPanel_With_Logo()
-        Dim i As LinkLabel
         LinkLabel_OpenFile = New LinkLabel
-        i = LinkLabel_OpenFile
-        With i
+        With LinkLabel_OpenFile
             .Name = "LinkLabel_OpenFile"
             .Text = "OPEN"
             .TextAlign = ContentAlignment.TopCenter
@@ -73,7 +71,7 @@ Public Class Form1
         End With
         Controls.Add(LinkLabel_OpenFile)
         ' DGV1 is docked Fill, so the label must be in front of it to be seen.
-        i.BringToFront()
+        LinkLabel_OpenFile.BringToFront()
     End Sub
 
     Private Sub OpenBAPLIE_Click(sender As Object, e As EventArgs) Handles mnuOpenFile.Click

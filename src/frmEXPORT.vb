@@ -23,12 +23,12 @@ Public Class frmEXPORT
         rbPOL.Checked = True
         ' The combo boxes are Sorted, so the distinct values show in alphabetical order whatever
         ' the grid order is.
-        cbPOL.Items.AddRange((From Row As Object In Form1.DGV1.Rows Select DirectCast(Row, DataGridViewRow)).Select(Function(Row) Row.Cells("POL").Value).Distinct().ToArray)
-        cbPOL1.Items.AddRange((From Row As Object In Form1.DGV1.Rows Select DirectCast(Row, DataGridViewRow)).Select(Function(Row) Row.Cells("POL").Value).Distinct().ToArray)
-        cbPOD.Items.AddRange((From Row As Object In Form1.DGV1.Rows Select DirectCast(Row, DataGridViewRow)).Select(Function(Row) Row.Cells("POD").Value).Distinct().ToArray)
-        cbOPERATOR.Items.AddRange((From Row As Object In Form1.DGV1.Rows Select DirectCast(Row, DataGridViewRow)).Select(Function(Row) Row.Cells("OPERATOR").Value).Distinct().ToArray)
+        cbPOL.Items.AddRange((From Row As DataGridViewRow In Form1.DGV1.Rows Select Row.Cells("POL").Value).Distinct().ToArray)
+        cbPOL1.Items.AddRange((From Row As DataGridViewRow In Form1.DGV1.Rows Select Row.Cells("POL").Value).Distinct().ToArray)
+        cbPOD.Items.AddRange((From Row As DataGridViewRow In Form1.DGV1.Rows Select Row.Cells("POD").Value).Distinct().ToArray)
+        cbOPERATOR.Items.AddRange((From Row As DataGridViewRow In Form1.DGV1.Rows Select Row.Cells("OPERATOR").Value).Distinct().ToArray)
         ' A bay is the first three characters of POSITION.
-        cbBAY.Items.AddRange((From Row As Object In Form1.DGV1.Rows Select DirectCast(Row, DataGridViewRow)).Select(Function(Row) Strings.Left(Row.Cells("POSITION").Value, 3)).Distinct().ToArray)
+        cbBAY.Items.AddRange((From Row As DataGridViewRow In Form1.DGV1.Rows Select Strings.Left(Row.Cells("POSITION").Value, 3)).Distinct().ToArray)
     End Sub
 
     Private Sub rbPOL_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbPOL.CheckedChanged
@@ -71,7 +71,7 @@ Public Class frmEXPORT
         ' Line breaks are stripped before splitting on the apostrophe, so each entry is one
         ' segment without its terminator. The header segments from the tag always come first in
         ' the file.
-        ExportList.AddRange(Form1.gbHeaderData.Tag.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+        ExportList.AddRange(Form1.gbHeaderData.Tag.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
 
         Select Case True
             Case rbPOL.Checked
@@ -81,11 +81,11 @@ Public Class frmEXPORT
                             ' Flag cells may hold DBNull. A null flag counts as false, so the row
                             ' is skipped unless another flag is true.
                             If (Not IsDBNull(Row.Cells("IsIMDG").Value) AndAlso Row.Cells("IsIMDG").Value = True) OrElse (Not IsDBNull(Row.Cells("IsOOG").Value) AndAlso Row.Cells("IsOOG").Value = True) OrElse (Not IsDBNull(Row.Cells("IsREEFER").Value) AndAlso Row.Cells("IsREEFER").Value = True) Then
-                                ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                                ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                                 cnt += 1
                             End If
                         Else
-                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                             cnt += 1
                         End If
 
@@ -96,11 +96,11 @@ Public Class frmEXPORT
                     If Row.Cells("POD").Value = cbPOD.SelectedItem Then
                         If cboxPOD_DG_RF_OOG.Checked Then
                             If (Not IsDBNull(Row.Cells("IsIMDG").Value) AndAlso Row.Cells("IsIMDG").Value = True) OrElse (Not IsDBNull(Row.Cells("IsOOG").Value) AndAlso Row.Cells("IsOOG").Value = True) OrElse (Not IsDBNull(Row.Cells("IsREEFER").Value) AndAlso Row.Cells("IsREEFER").Value = True) Then
-                                ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                                ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                                 cnt += 1
                             End If
                         Else
-                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                             cnt += 1
                         End If
                     End If
@@ -108,14 +108,14 @@ Public Class frmEXPORT
             Case rbPOLPlusPOD.Checked
                 For Each Row As DataGridViewRow In Form1.DGV1.Rows
                     If Row.Cells("POL").Value = cbPOL1.SelectedItem And Row.Cells("POD").Value = cbPOD1.SelectedItem Then
-                        ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                        ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                         cnt += 1
                     End If
                 Next
             Case rbOPERATOR.Checked
                 For Each Row As DataGridViewRow In Form1.DGV1.Rows
                     If Row.Cells("OPERATOR").Value = cbOPERATOR.SelectedItem Then
-                        ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                        ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                         cnt += 1
                     End If
                 Next
@@ -126,7 +126,7 @@ Public Class frmEXPORT
                             ' Uses the same three-character prefix that fills cbBAY. Each bay
                             ' appears once in the list, so each row matches at most one bay.
                             If row.Cells("POSITION").Value.ToString.StartsWith(bay) Then
-                                ExportList.AddRange(row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                                ExportList.AddRange(row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                                 cnt += 1
                             End If
                         Next
@@ -138,7 +138,7 @@ Public Class frmEXPORT
                 For Each Row As DataGridViewRow In Form1.DGV1.Rows
                     If Not IsDBNull(Row.Cells("IsIMDG").Value) Then
                         If Row.Cells("IsIMDG").Value = True Then
-                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                             cnt += 1
                         End If
                     End If
@@ -147,7 +147,7 @@ Public Class frmEXPORT
                 For Each Row As DataGridViewRow In Form1.DGV1.Rows
                     If Not IsDBNull(Row.Cells("IsOOG").Value) Then
                         If Row.Cells("IsOOG").Value = True Then
-                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                             cnt += 1
                         End If
                     End If
@@ -156,7 +156,7 @@ Public Class frmEXPORT
                 For Each Row As DataGridViewRow In Form1.DGV1.Rows
                     If Not IsDBNull(Row.Cells("IsREEFER").Value) Then
                         If Row.Cells("IsREEFER").Value = True Then
-                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                            ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                             cnt += 1
                         End If
                     End If
@@ -164,7 +164,7 @@ Public Class frmEXPORT
             Case rbDGRFOOG.Checked
                 For Each Row As DataGridViewRow In Form1.DGV1.Rows
                     If (Not IsDBNull(Row.Cells("IsIMDG").Value) AndAlso Row.Cells("IsIMDG").Value = True) OrElse (Not IsDBNull(Row.Cells("IsOOG").Value) AndAlso Row.Cells("IsOOG").Value = True) OrElse (Not IsDBNull(Row.Cells("IsREEFER").Value) AndAlso Row.Cells("IsREEFER").Value = True) Then
-                        ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'").ToArray)
+                        ExportList.AddRange(Row.Cells("OriginalBAPLIEData").Value.ToString.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").Split("'"))
                         cnt += 1
                     End If
                 Next
@@ -207,7 +207,7 @@ Public Class frmEXPORT
         cbPOD1.Items.Clear()
         ' Only PODs that occur with the chosen POL are offered, so every POL and POD pair the user
         ' can pick matches at least one container.
-        cbPOD1.Items.AddRange((From Row As Object In Form1.DGV1.Rows Select DirectCast(Row, DataGridViewRow)).Where(Function(Row) Row.Cells("POL").Value = cbPOL1.SelectedItem).Select(Function(Row) Row.Cells("POD").Value).Distinct.ToArray)
+        cbPOD1.Items.AddRange((From Row As DataGridViewRow In Form1.DGV1.Rows Where Row.Cells("POL").Value = cbPOL1.SelectedItem Select Row.Cells("POD").Value).Distinct.ToArray)
         cbPOD1.Enabled = cbPOL1.SelectedItem <> ""
         lbPODPlus.Enabled = cbPOD1.Enabled
     End Sub
